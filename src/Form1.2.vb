@@ -281,4 +281,28 @@ ERR1:
         End Select
     End Sub
 
+    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        cIndex = 99             '選択なしで始める
+        ESTARTF()               'Eスタートの案内
+    End Sub
+
+    ''' <summary>
+    ''' Swaps the BackColor of the selected tile and the clicked tile and ends the selection mark.
+    ''' The status shows "Conprite" when every tile's BackColor is the colour its Tag names.
+    ''' </summary>
+    Private Sub CheckC(sButton As Button, cButton As Button)
+        Dim iro As Color        '入れ替え用の色
+        iro = sButton.BackColor
+        sButton.BackColor = cButton.BackColor
+        cButton.BackColor = iro
+        sButton.ForeColor = Color.Black
+
+        ToolStripStatusLabel1.Text = "Conprite"
+        For Each ctl As Control In Me.Controls
+            If TypeOf ctl Is Button AndAlso ctl.BackColor <> Color.FromName(ctl.Tag) Then
+                ToolStripStatusLabel1.Text = ""     'まだ揃っていない
+            End If
+        Next
+    End Sub
+
 End Class
