@@ -281,6 +281,266 @@ ERR1:
         End Select
     End Sub
 
+    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs) Handles Button12.Click
+        Select Case cIndex
+            Case 7
+                cIndex = 99
+                CheckC(Button7, Button12)
+            Case 11
+                cIndex = 99
+                CheckC(Button11, Button12)
+            Case 12
+                cIndex = 99
+                Button12.ForeColor = Color.Black
+            Case 16
+                cIndex = 99
+                CheckC(Button16, Button12)
+            Case 99
+                cIndex = 12
+                Button12.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button13_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click
+        Select Case cIndex
+            Case 9
+                cIndex = 99
+                CheckC(Button9, Button13)
+            Case 13
+                cIndex = 99
+                Button13.ForeColor = Color.Black
+            Case 14
+                cIndex = 99
+                CheckC(Button14, Button13)
+            Case 18
+                cIndex = 99
+                CheckC(Button18, Button13)
+            Case 99
+                cIndex = 13
+                Button13.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs) Handles Button14.Click
+        Select Case cIndex
+            Case 10
+                cIndex = 99
+                CheckC(Button10, Button14)
+            Case 13
+                cIndex = 99
+                CheckC(Button13, Button14)
+            Case 14
+                cIndex = 99
+                Button14.ForeColor = Color.Black
+            Case 19
+                cIndex = 99
+                CheckC(Button19, Button14)
+            Case 99
+                cIndex = 14
+                Button14.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button15_Click(sender As System.Object, e As System.EventArgs) Handles Button15.Click
+        Select Case cIndex
+            Case 11
+                cIndex = 99
+                CheckC(Button11, Button15)
+            Case 15
+                cIndex = 99
+                Button15.ForeColor = Color.Black
+            Case 16
+                cIndex = 99
+                CheckC(Button16, Button15)
+            Case 20
+                cIndex = 99
+                CheckC(Button20, Button15)
+            Case 99
+                cIndex = 15
+                Button15.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button16_Click(sender As System.Object, e As System.EventArgs) Handles Button16.Click
+        Select Case cIndex
+            Case 12
+                cIndex = 99
+                CheckC(Button12, Button16)
+            Case 15
+                cIndex = 99
+                CheckC(Button15, Button16)
+            Case 16
+                cIndex = 99
+                Button16.ForeColor = Color.Black
+            Case 17
+                cIndex = 99
+                CheckC(Button17, Button16)
+            Case 21
+                cIndex = 99
+                CheckC(Button21, Button16)
+            Case 99
+                cIndex = 16
+                Button16.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button17_Click(sender As System.Object, e As System.EventArgs) Handles Button17.Click
+        Select Case cIndex
+            Case 16
+                cIndex = 99
+                CheckC(Button16, Button17)
+            Case 17
+                cIndex = 99
+                Button17.ForeColor = Color.Black
+            Case 18
+                cIndex = 99
+                CheckC(Button18, Button17)
+            Case 22
+                cIndex = 99
+                CheckC(Button22, Button17)
+            Case 99
+                cIndex = 17
+                Button17.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button18_Click(sender As System.Object, e As System.EventArgs) Handles Button18.Click
+        Select Case cIndex
+            Case 13
+                cIndex = 99
+                CheckC(Button13, Button18)
+            Case 17
+                cIndex = 99
+                CheckC(Button17, Button18)
+            Case 18
+                cIndex = 99
+                Button18.ForeColor = Color.Black
+            Case 19
+                cIndex = 99
+                CheckC(Button19, Button18)
+            Case 23
+                cIndex = 99
+                CheckC(Button23, Button18)
+            Case 99
+                cIndex = 18
+                Button18.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button19_Click(sender As System.Object, e As System.EventArgs) Handles Button19.Click
+        Select Case cIndex
+            Case 14
+                cIndex = 99
+                CheckC(Button14, Button19)
+            Case 18
+                cIndex = 99
+                CheckC(Button18, Button19)
+            Case 19
+                cIndex = 99
+                Button19.ForeColor = Color.Black
+            Case 24
+                cIndex = 99
+                CheckC(Button24, Button19)
+            Case 99
+                cIndex = 19
+                Button19.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button20_Click(sender As System.Object, e As System.EventArgs) Handles Button20.Click
+        Select Case cIndex
+            Case 15
+                cIndex = 99
+                CheckC(Button15, Button20)
+            Case 20
+                cIndex = 99
+                Button20.ForeColor = Color.Black
+            Case 21
+                cIndex = 99
+                CheckC(Button21, Button20)
+            Case 99
+                cIndex = 20
+                Button20.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button21_Click(sender As System.Object, e As System.EventArgs) Handles Button21.Click
+        Select Case cIndex
+            Case 16
+                cIndex = 99
+                CheckC(Button16, Button21)
+            Case 20
+                cIndex = 99
+                CheckC(Button20, Button21)
+            Case 21
+                cIndex = 99
+                Button21.ForeColor = Color.Black
+            Case 22
+                cIndex = 99
+                CheckC(Button22, Button21)
+            Case 99
+                cIndex = 21
+                Button21.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button22_Click(sender As System.Object, e As System.EventArgs) Handles Button22.Click
+        Select Case cIndex
+            Case 17
+                cIndex = 99
+                CheckC(Button17, Button22)
+            Case 21
+                cIndex = 99
+                CheckC(Button21, Button22)
+            Case 22
+                cIndex = 99
+                Button22.ForeColor = Color.Black
+            Case 23
+                cIndex = 99
+                CheckC(Button23, Button22)
+            Case 99
+                cIndex = 22
+                Button22.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button23_Click(sender As System.Object, e As System.EventArgs) Handles Button23.Click
+        Select Case cIndex
+            Case 18
+                cIndex = 99
+                CheckC(Button18, Button23)
+            Case 22
+                cIndex = 99
+                CheckC(Button22, Button23)
+            Case 23
+                cIndex = 99
+                Button23.ForeColor = Color.Black
+            Case 24
+                cIndex = 99
+                CheckC(Button24, Button23)
+            Case 99
+                cIndex = 23
+                Button23.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button24_Click(sender As System.Object, e As System.EventArgs) Handles Button24.Click
+        Select Case cIndex
+            Case 19
+                cIndex = 99
+                CheckC(Button19, Button24)
+            Case 23
+                cIndex = 99
+                CheckC(Button23, Button24)
+            Case 24
+                cIndex = 99
+                Button24.ForeColor = Color.Black
+            Case 99
+                cIndex = 24
+                Button24.ForeColor = Color.White
+        End Select
+    End Sub
+
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         cIndex = 99             '選択なしで始める
         ESTARTF()               'Eスタートの案内
