@@ -565,4 +565,34 @@ ERR1:
         Next
     End Sub
 
+    ''' <summary>
+    ''' Mixes the board by kaisu random swaps of two tiles through CheckC.
+    ''' </summary>
+    Private Sub Shaffle(kaisu As Integer)
+        Dim i As Integer
+        Randomize()
+        For i = 1 To kaisu
+            CheckC(Me.Controls("Button" & Int(Rnd() * 24 + 1)), Me.Controls("Button" & Int(Rnd() * 24 + 1)))
+        Next
+    End Sub
+
+    Private Sub スタートToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles スタートToolStripMenuItem.Click
+        If cIndex <> 99 Then
+            Me.Controls("Button" & cIndex).ForeColor = Color.Black   '選択の取り消し
+        End If
+        cIndex = 99
+    End Sub
+
+    Private Sub 回混ぜるToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 回混ぜるToolStripMenuItem.Click
+        Shaffle(100)
+    End Sub
+
+    Private Sub 回混ぜるToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles 回混ぜるToolStripMenuItem1.Click
+        Shaffle(200)
+    End Sub
+
+    Private Sub 回混ぜるToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles 回混ぜるToolStripMenuItem2.Click
+        Shaffle(300)
+    End Sub
+
 End Class
