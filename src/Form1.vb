@@ -1,488 +1,598 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class Form1
+Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Dim cIndex As Integer
-    Dim cShaffle As Integer = 1
-    Dim cSinc As Integer
-
-    Public Sub New()
-        InitializeComponent()
-    End Sub
-
-    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
-    <System.Diagnostics.DebuggerNonUserCode()> _
-    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The Finally makes sure the base form is still disposed if disposing the components
-        ' throws.
-        Try
-            ' components is never assigned in InitializeComponent, so this check is what keeps it
-            ' from failing on Nothing. When disposing is False, the managed components are left
-            ' alone.
-            If disposing AndAlso components IsNot Nothing Then
-                components.Dispose()
-            End If
-        Finally
-            MyBase.Dispose(disposing)
-        End Try
-    End Sub
-
-    'Windows フォーム デザイナーで必要です。
-    Private components As System.ComponentModel.IContainer
-
-    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
-    'Windows フォーム デザイナーを使用して変更できます。  
-    'コード エディターを使って変更しないでください。
-    <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponent()
-        Me.Button1 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
-        Me.Button3 = New System.Windows.Forms.Button()
-        Me.Button4 = New System.Windows.Forms.Button()
-        Me.Button5 = New System.Windows.Forms.Button()
-        Me.Button6 = New System.Windows.Forms.Button()
-        Me.Button7 = New System.Windows.Forms.Button()
-        Me.Button8 = New System.Windows.Forms.Button()
-        Me.Button9 = New System.Windows.Forms.Button()
-        Me.Button10 = New System.Windows.Forms.Button()
-        Me.Button11 = New System.Windows.Forms.Button()
-        Me.Button12 = New System.Windows.Forms.Button()
-        Me.Button13 = New System.Windows.Forms.Button()
-        Me.Button14 = New System.Windows.Forms.Button()
-        Me.Button15 = New System.Windows.Forms.Button()
-        Me.Button16 = New System.Windows.Forms.Button()
-        Me.Button17 = New System.Windows.Forms.Button()
-        Me.Button18 = New System.Windows.Forms.Button()
-        Me.Button19 = New System.Windows.Forms.Button()
-        Me.Button20 = New System.Windows.Forms.Button()
-        Me.Button21 = New System.Windows.Forms.Button()
-        Me.Button22 = New System.Windows.Forms.Button()
-        Me.Button23 = New System.Windows.Forms.Button()
-        Me.Button24 = New System.Windows.Forms.Button()
-        Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
-        Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
-        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.スタートToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.回混ぜるToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.回混ぜるToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.回混ぜるToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.StatusStrip1.SuspendLayout()
-        Me.MenuStrip1.SuspendLayout()
-        Me.SuspendLayout()
-        '
-        'Button1
-        '
-        Me.Button1.BackColor = System.Drawing.Color.Red
-        Me.Button1.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Button1.Location = New System.Drawing.Point(32, 35)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(113, 81)
-        Me.Button1.TabIndex = 0
-        Me.Button1.Tag = "Red"
-        Me.Button1.Text = "1"
-        Me.Button1.UseVisualStyleBackColor = False
-        '
-        'Button2
-        '
-        Me.Button2.BackColor = System.Drawing.Color.Red
-        Me.Button2.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button2.Location = New System.Drawing.Point(151, 35)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(113, 81)
-        Me.Button2.TabIndex = 1
-        Me.Button2.Tag = "Red"
-        Me.Button2.Text = "2"
-        Me.Button2.UseVisualStyleBackColor = False
-        '
-        'Button3
-        '
-        Me.Button3.BackColor = System.Drawing.Color.Red
-        Me.Button3.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button3.Location = New System.Drawing.Point(270, 35)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(113, 81)
-        Me.Button3.TabIndex = 2
-        Me.Button3.Tag = "Red"
-        Me.Button3.Text = "3"
-        Me.Button3.UseVisualStyleBackColor = False
-        '
-        'Button4
-        '
-        Me.Button4.BackColor = System.Drawing.Color.Red
-        Me.Button4.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button4.Location = New System.Drawing.Point(389, 35)
-        Me.Button4.Name = "Button4"
-        Me.Button4.Size = New System.Drawing.Size(113, 81)
-        Me.Button4.TabIndex = 3
-        Me.Button4.Tag = "Red"
-        Me.Button4.Text = "4"
-        Me.Button4.UseVisualStyleBackColor = False
-        '
-        'Button5
-        '
-        Me.Button5.BackColor = System.Drawing.Color.Red
-        Me.Button5.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button5.Location = New System.Drawing.Point(508, 35)
-        Me.Button5.Name = "Button5"
-        Me.Button5.Size = New System.Drawing.Size(113, 81)
-        Me.Button5.TabIndex = 4
-        Me.Button5.Tag = "Red"
-        Me.Button5.Text = "5"
-        Me.Button5.UseVisualStyleBackColor = False
-        '
-        'Button6
-        '
-        Me.Button6.BackColor = System.Drawing.Color.Blue
-        Me.Button6.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button6.Location = New System.Drawing.Point(32, 122)
-        Me.Button6.Name = "Button6"
-        Me.Button6.Size = New System.Drawing.Size(113, 81)
-        Me.Button6.TabIndex = 5
-        Me.Button6.Tag = "Blue"
-        Me.Button6.Text = "6"
-        Me.Button6.UseVisualStyleBackColor = False
-        '
-        'Button7
-        '
-        Me.Button7.BackColor = System.Drawing.Color.Lime
-        Me.Button7.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button7.Location = New System.Drawing.Point(151, 122)
-        Me.Button7.Name = "Button7"
-        Me.Button7.Size = New System.Drawing.Size(113, 81)
-        Me.Button7.TabIndex = 6
-        Me.Button7.Tag = "Lime"
-        Me.Button7.Text = "7"
-        Me.Button7.UseVisualStyleBackColor = False
-        '
-        'Button8
-        '
-        Me.Button8.BackColor = System.Drawing.Color.Lime
-        Me.Button8.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button8.Location = New System.Drawing.Point(270, 122)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(113, 81)
-        Me.Button8.TabIndex = 7
-        Me.Button8.Tag = "Lime"
-        Me.Button8.Text = "8"
-        Me.Button8.UseVisualStyleBackColor = False
-        '
-        'Button9
-        '
-        Me.Button9.BackColor = System.Drawing.Color.Lime
-        Me.Button9.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button9.Location = New System.Drawing.Point(389, 122)
-        Me.Button9.Name = "Button9"
-        Me.Button9.Size = New System.Drawing.Size(113, 81)
-        Me.Button9.TabIndex = 8
-        Me.Button9.Tag = "Lime"
-        Me.Button9.Text = "9"
-        Me.Button9.UseVisualStyleBackColor = False
-        '
-        'Button10
-        '
-        Me.Button10.BackColor = System.Drawing.Color.Red
-        Me.Button10.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button10.Location = New System.Drawing.Point(508, 122)
-        Me.Button10.Name = "Button10"
-        Me.Button10.Size = New System.Drawing.Size(113, 81)
-        Me.Button10.TabIndex = 9
-        Me.Button10.Tag = "Red"
-        Me.Button10.Text = "10"
-        Me.Button10.UseVisualStyleBackColor = False
-        '
-        'Button11
-        '
-        Me.Button11.BackColor = System.Drawing.Color.Blue
-        Me.Button11.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button11.Location = New System.Drawing.Point(32, 209)
-        Me.Button11.Name = "Button11"
-        Me.Button11.Size = New System.Drawing.Size(113, 81)
-        Me.Button11.TabIndex = 10
-        Me.Button11.Tag = "Blue"
-        Me.Button11.Text = "11"
-        Me.Button11.UseVisualStyleBackColor = False
-        '
-        'Button12
-        '
-        Me.Button12.BackColor = System.Drawing.Color.Lime
-        Me.Button12.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button12.Location = New System.Drawing.Point(151, 209)
-        Me.Button12.Name = "Button12"
-        Me.Button12.Size = New System.Drawing.Size(113, 81)
-        Me.Button12.TabIndex = 11
-        Me.Button12.Tag = "Lime"
-        Me.Button12.Text = "12"
-        Me.Button12.UseVisualStyleBackColor = False
-        '
-        'Button13
-        '
-        Me.Button13.BackColor = System.Drawing.Color.Lime
-        Me.Button13.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button13.Location = New System.Drawing.Point(389, 209)
-        Me.Button13.Name = "Button13"
-        Me.Button13.Size = New System.Drawing.Size(113, 81)
-        Me.Button13.TabIndex = 12
-        Me.Button13.Tag = "Lime"
-        Me.Button13.Text = "13"
-        Me.Button13.UseVisualStyleBackColor = False
-        '
-        'Button14
-        '
-        Me.Button14.BackColor = System.Drawing.Color.Red
-        Me.Button14.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button14.Location = New System.Drawing.Point(508, 209)
-        Me.Button14.Name = "Button14"
-        Me.Button14.Size = New System.Drawing.Size(113, 81)
-        Me.Button14.TabIndex = 13
-        Me.Button14.Tag = "Red"
-        Me.Button14.Text = "14"
-        Me.Button14.UseVisualStyleBackColor = False
-        '
-        'Button15
-        '
-        Me.Button15.BackColor = System.Drawing.Color.Blue
-        Me.Button15.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button15.Location = New System.Drawing.Point(32, 296)
-        Me.Button15.Name = "Button15"
-        Me.Button15.Size = New System.Drawing.Size(113, 81)
-        Me.Button15.TabIndex = 14
-        Me.Button15.Tag = "Blue"
-        Me.Button15.Text = "15"
-        Me.Button15.UseVisualStyleBackColor = False
-        '
-        'Button16
-        '
-        Me.Button16.BackColor = System.Drawing.Color.Lime
-        Me.Button16.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button16.Location = New System.Drawing.Point(151, 296)
-        Me.Button16.Name = "Button16"
-        Me.Button16.Size = New System.Drawing.Size(113, 81)
-        Me.Button16.TabIndex = 15
-        Me.Button16.Tag = "Lime"
-        Me.Button16.Text = "16"
-        Me.Button16.UseVisualStyleBackColor = False
-        '
-        'Button17
-        '
-        Me.Button17.BackColor = System.Drawing.Color.Lime
-        Me.Button17.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button17.Location = New System.Drawing.Point(270, 296)
-        Me.Button17.Name = "Button17"
-        Me.Button17.Size = New System.Drawing.Size(113, 81)
-        Me.Button17.TabIndex = 16
-        Me.Button17.Tag = "Lime"
-        Me.Button17.Text = "17"
-        Me.Button17.UseVisualStyleBackColor = False
-        '
-        'Button18
-        '
-        Me.Button18.BackColor = System.Drawing.Color.Lime
-        Me.Button18.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button18.Location = New System.Drawing.Point(389, 296)
-        Me.Button18.Name = "Button18"
-        Me.Button18.Size = New System.Drawing.Size(113, 81)
-        Me.Button18.TabIndex = 17
-        Me.Button18.Tag = "Lime"
-        Me.Button18.Text = "18"
-        Me.Button18.UseVisualStyleBackColor = False
-        '
-        'Button19
-        '
-        Me.Button19.BackColor = System.Drawing.Color.Red
-        Me.Button19.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button19.Location = New System.Drawing.Point(508, 296)
-        Me.Button19.Name = "Button19"
-        Me.Button19.Size = New System.Drawing.Size(113, 81)
-        Me.Button19.TabIndex = 18
-        Me.Button19.Tag = "Red"
-        Me.Button19.Text = "19"
-        Me.Button19.UseVisualStyleBackColor = False
-        '
-        'Button20
-        '
-        Me.Button20.BackColor = System.Drawing.Color.Blue
-        Me.Button20.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button20.Location = New System.Drawing.Point(32, 383)
-        Me.Button20.Name = "Button20"
-        Me.Button20.Size = New System.Drawing.Size(113, 81)
-        Me.Button20.TabIndex = 19
-        Me.Button20.Tag = "Blue"
-        Me.Button20.Text = "20"
-        Me.Button20.UseVisualStyleBackColor = False
-        '
-        'Button21
-        '
-        Me.Button21.BackColor = System.Drawing.Color.Blue
-        Me.Button21.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button21.Location = New System.Drawing.Point(151, 383)
-        Me.Button21.Name = "Button21"
-        Me.Button21.Size = New System.Drawing.Size(113, 81)
-        Me.Button21.TabIndex = 20
-        Me.Button21.Tag = "Blue"
-        Me.Button21.Text = "21"
-        Me.Button21.UseVisualStyleBackColor = False
-        '
-        'Button22
-        '
-        Me.Button22.BackColor = System.Drawing.Color.Blue
-        Me.Button22.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button22.Location = New System.Drawing.Point(270, 383)
-        Me.Button22.Name = "Button22"
-        Me.Button22.Size = New System.Drawing.Size(113, 81)
-        Me.Button22.TabIndex = 21
-        Me.Button22.Tag = "Blue"
-        Me.Button22.Text = "22"
-        Me.Button22.UseVisualStyleBackColor = False
-        '
-        'Button23
-        '
-        Me.Button23.BackColor = System.Drawing.Color.Blue
-        Me.Button23.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button23.Location = New System.Drawing.Point(389, 383)
-        Me.Button23.Name = "Button23"
-        Me.Button23.Size = New System.Drawing.Size(113, 81)
-        Me.Button23.TabIndex = 22
-        Me.Button23.Tag = "Blue"
-        Me.Button23.Text = "23"
-        Me.Button23.UseVisualStyleBackColor = False
-        '
-        'Button24
-        '
-        Me.Button24.BackColor = System.Drawing.Color.Blue
-        Me.Button24.Font = New System.Drawing.Font("MS UI Gothic", 48.0!, System.Drawing.FontStyle.Bold)
-        Me.Button24.Location = New System.Drawing.Point(508, 383)
-        Me.Button24.Name = "Button24"
-        Me.Button24.Size = New System.Drawing.Size(113, 81)
-        Me.Button24.TabIndex = 23
-        Me.Button24.Tag = "Blue"
-        Me.Button24.Text = "24"
-        Me.Button24.UseVisualStyleBackColor = False
-        '
-        'StatusStrip1
-        '
-        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabel1})
-        Me.StatusStrip1.Location = New System.Drawing.Point(0, 476)
-        Me.StatusStrip1.Name = "StatusStrip1"
-        Me.StatusStrip1.Size = New System.Drawing.Size(693, 23)
-        Me.StatusStrip1.TabIndex = 24
-        '
-        'ToolStripStatusLabel1
-        '
-        Me.ToolStripStatusLabel1.Name = "ToolStripStatusLabel1"
-        Me.ToolStripStatusLabel1.Size = New System.Drawing.Size(57, 18)
-        Me.ToolStripStatusLabel1.Text = "Conprite"
-        '
-        'MenuStrip1
-        '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.スタートToolStripMenuItem})
-        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
-        Me.MenuStrip1.Name = "MenuStrip1"
-        Me.MenuStrip1.Size = New System.Drawing.Size(693, 26)
-        Me.MenuStrip1.TabIndex = 25
-        Me.MenuStrip1.Text = "MenuStrip1"
-        '
-        'スタートToolStripMenuItem
-        '
-        Me.スタートToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.回混ぜるToolStripMenuItem, Me.回混ぜるToolStripMenuItem1, Me.回混ぜるToolStripMenuItem2})
-        Me.スタートToolStripMenuItem.Name = "スタートToolStripMenuItem"
-        Me.スタートToolStripMenuItem.Size = New System.Drawing.Size(68, 22)
-        Me.スタートToolStripMenuItem.Text = "スタート"
-        '
-        '回混ぜるToolStripMenuItem
-        '
-        Me.回混ぜるToolStripMenuItem.Name = "回混ぜるToolStripMenuItem"
-        Me.回混ぜるToolStripMenuItem.Size = New System.Drawing.Size(172, 22)
-        Me.回混ぜるToolStripMenuItem.Text = "１００回混ぜる。"
-        '
-        '回混ぜるToolStripMenuItem1
-        '
-        Me.回混ぜるToolStripMenuItem1.Name = "回混ぜるToolStripMenuItem1"
-        Me.回混ぜるToolStripMenuItem1.Size = New System.Drawing.Size(172, 22)
-        Me.回混ぜるToolStripMenuItem1.Text = "２００回混ぜる。"
-        '
-        '回混ぜるToolStripMenuItem2
-        '
-        Me.回混ぜるToolStripMenuItem2.Name = "回混ぜるToolStripMenuItem2"
-        Me.回混ぜるToolStripMenuItem2.Size = New System.Drawing.Size(172, 22)
-        Me.回混ぜるToolStripMenuItem2.Text = "３００回混ぜる。"
-        '
-        'Form1
-        '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(693, 499)
-        Me.Controls.Add(Me.StatusStrip1)
-        Me.Controls.Add(Me.MenuStrip1)
-        Me.Controls.Add(Me.Button24)
-        Me.Controls.Add(Me.Button23)
-        Me.Controls.Add(Me.Button22)
-        Me.Controls.Add(Me.Button21)
-        Me.Controls.Add(Me.Button20)
-        Me.Controls.Add(Me.Button19)
-        Me.Controls.Add(Me.Button18)
-        Me.Controls.Add(Me.Button17)
-        Me.Controls.Add(Me.Button16)
-        Me.Controls.Add(Me.Button15)
-        Me.Controls.Add(Me.Button14)
-        Me.Controls.Add(Me.Button13)
-        Me.Controls.Add(Me.Button12)
-        Me.Controls.Add(Me.Button11)
-        Me.Controls.Add(Me.Button10)
-        Me.Controls.Add(Me.Button9)
-        Me.Controls.Add(Me.Button8)
-        Me.Controls.Add(Me.Button7)
-        Me.Controls.Add(Me.Button6)
-        Me.Controls.Add(Me.Button5)
-        Me.Controls.Add(Me.Button4)
-        Me.Controls.Add(Me.Button3)
-        Me.Controls.Add(Me.Button2)
-        Me.Controls.Add(Me.Button1)
-        Me.MainMenuStrip = Me.MenuStrip1
-        Me.Name = "Form1"
-        Me.Text = "３×８（スリーエイト）"
-        Me.StatusStrip1.ResumeLayout(False)
-        Me.StatusStrip1.PerformLayout()
-        Me.MenuStrip1.ResumeLayout(False)
-        Me.MenuStrip1.PerformLayout()
-        Me.ResumeLayout(False)
-        Me.PerformLayout()
-
-    End Sub
     ''' <summary>
-    ''' The 24 tiles sit in a 5×5 grid, stepping 119 px across and 87 px down. The middle cell of
-    ''' the third row is left empty. Each Tag holds the name of that tile's BackColor, and each Text
-    ''' holds its number.
+    ''' Shows the EStart dialog and returns "Install" unless the first field of ESTART.ini is
+    ''' exactly "E START アプリ", in which case it returns "Not".
     ''' </summary>
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Button2 As System.Windows.Forms.Button
-    Friend WithEvents Button3 As System.Windows.Forms.Button
-    Friend WithEvents Button4 As System.Windows.Forms.Button
-    Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents Button6 As System.Windows.Forms.Button
-    Friend WithEvents Button7 As System.Windows.Forms.Button
-    Friend WithEvents Button8 As System.Windows.Forms.Button
-    Friend WithEvents Button9 As System.Windows.Forms.Button
-    Friend WithEvents Button10 As System.Windows.Forms.Button
-    Friend WithEvents Button11 As System.Windows.Forms.Button
-    Friend WithEvents Button12 As System.Windows.Forms.Button
-    Friend WithEvents Button13 As System.Windows.Forms.Button
-    Friend WithEvents Button14 As System.Windows.Forms.Button
-    Friend WithEvents Button15 As System.Windows.Forms.Button
-    Friend WithEvents Button16 As System.Windows.Forms.Button
-    Friend WithEvents Button17 As System.Windows.Forms.Button
-    Friend WithEvents Button18 As System.Windows.Forms.Button
-    Friend WithEvents Button19 As System.Windows.Forms.Button
-    Friend WithEvents Button20 As System.Windows.Forms.Button
-    Friend WithEvents Button21 As System.Windows.Forms.Button
-    Friend WithEvents Button22 As System.Windows.Forms.Button
-    Friend WithEvents Button23 As System.Windows.Forms.Button
-    Friend WithEvents Button24 As System.Windows.Forms.Button
-    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
-    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
-    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
-    Friend WithEvents スタートToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 回混ぜるToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 回混ぜるToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents 回混ぜるToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Private Function ESTARTF() As String
+        '内部関数////////////////////////////
+        Dim btn As EStart       'Eスタート用処理
+        Dim readstr As String   '読み込む文字列用
+        Dim cn As Integer       'ファイルナンバー
+        Dim bunki As String     '文字列分岐
+        ' FreeFile must be called before FileOpen so the number passed to it is not already in
+        ' use.
+        cn = FreeFile()         'まだ使ってないファイルナンバーの取得
+        bunki = ""              '分岐用文字列の初期化
+
+        ' From here any runtime error jumps to ERR1 instead of being thrown to the caller.
+        On Error GoTo ERR1      'ファイルが無ければERR1へジャンプ
+
+        FileOpen(cn, "ESTART.ini", OpenMode.Input)   'ESTART FILEのオープン
+        ' Input reads only up to the first comma or line end, so only that first field is
+        ' compared.
+        Input(cn, readstr)     'テキストの読み込み
+        ' A readstr left unset compares as an empty string, so it also leads to the dialog.
+        If readstr <> "E START アプリ" Then
+            btn = New EStart
+            ' ShowDialog blocks until the EStart form closes, so the return value is set only
+            ' afterwards.
+            btn.ShowDialog()
+            ESTARTF = "Install"
+        Else
+            ESTARTF = "Not"
+        End If
+
+        FileClose(cn)           'ファイルのクローズ
+        Exit Function           '通常終了
+
+ERR1:
+        FileClose(cn)           'エラーファイルのクローズ
+        ' Resume Next continues at the statement after the one that failed rather than leaving the
+        ' function, so a failed open or read still falls through to the statements after it.
+        Resume Next
+    End Function
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        ' cIndex holds the number of the selected tile, with 99 meaning none. Clicking the
+        ' selected tile again cancels, clicking a listed neighbour passes both tiles to CheckC,
+        ' and any other tile is ignored so the selection stays.
+        Select Case cIndex
+            Case 1
+                ' Setting cIndex back to 99 cancels the selection, so the next click starts a new
+                ' one.
+                cIndex = 99
+                Button1.ForeColor = Color.Black
+            Case 2
+                ' Reset before CheckC, so the selection is already cleared whatever CheckC does.
+                cIndex = 99
+                ' The previously selected tile goes first and the clicked tile second, the same
+                ' order in every handler.
+                CheckC(Button2, Button1)
+            Case 6
+                cIndex = 99
+                CheckC(Button6, Button1)
+            Case 99
+                cIndex = 1
+                ' White text is the only mark of the selected tile; cancelling sets it back to
+                ' Black.
+                Button1.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        Select Case cIndex
+            Case 1
+                cIndex = 99
+                CheckC(Button1, Button2)
+            Case 2
+                cIndex = 99
+                Button2.ForeColor = Color.Black
+            Case 3
+                cIndex = 99
+                CheckC(Button3, Button2)
+            Case 7
+                cIndex = 99
+                CheckC(Button7, Button2)
+            Case 99
+                cIndex = 2
+                Button2.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
+        Select Case cIndex
+            Case 2
+                cIndex = 99
+                CheckC(Button2, Button3)
+            Case 3
+                cIndex = 99
+                Button3.ForeColor = Color.Black
+            Case 4
+                cIndex = 99
+                CheckC(Button4, Button3)
+            Case 8
+                cIndex = 99
+                CheckC(Button8, Button3)
+            Case 99
+                cIndex = 3
+                Button3.ForeColor = Color.White
+        End Select
+
+    End Sub
+
+    Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
+        Select Case cIndex
+            Case 3
+                cIndex = 99
+                CheckC(Button3, Button4)
+            Case 4
+                cIndex = 99
+                Button4.ForeColor = Color.Black
+            Case 5
+                cIndex = 99
+                CheckC(Button5, Button4)
+            Case 9
+                cIndex = 99
+                CheckC(Button9, Button4)
+            Case 99
+                cIndex = 4
+                Button4.ForeColor = Color.White
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Only 4 and 10 are accepted as neighbours here, not 6.
+    ''' </summary>
+    Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
+        Select Case cIndex
+            Case 4
+                cIndex = 99
+                CheckC(Button4, Button5)
+            Case 5
+                cIndex = 99
+                Button5.ForeColor = Color.Black
+            Case 10
+                cIndex = 99
+                CheckC(Button10, Button5)
+            Case 99
+                cIndex = 5
+                Button5.ForeColor = Color.White
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Only 1, 7 and 11 are accepted as neighbours here, not 5.
+    ''' </summary>
+    Private Sub Button6_Click(sender As System.Object, e As System.EventArgs) Handles Button6.Click
+        Select Case cIndex
+            Case 1
+                cIndex = 99
+                CheckC(Button1, Button6)
+            Case 6
+                cIndex = 99
+                Button6.ForeColor = Color.Black
+            Case 7
+                cIndex = 99
+                CheckC(Button7, Button6)
+            Case 11
+                cIndex = 99
+                CheckC(Button11, Button6)
+            Case 99
+                cIndex = 6
+                Button6.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button7_Click(sender As System.Object, e As System.EventArgs) Handles Button7.Click
+        Select Case cIndex
+            Case 2
+                cIndex = 99
+                CheckC(Button2, Button7)
+            Case 6
+                cIndex = 99
+                CheckC(Button6, Button7)
+            Case 7
+                cIndex = 99
+                Button7.ForeColor = Color.Black
+            Case 8
+                cIndex = 99
+                CheckC(Button8, Button7)
+            Case 12
+                cIndex = 99
+                CheckC(Button12, Button7)
+            Case 99
+                cIndex = 7
+                Button7.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button8_Click(sender As System.Object, e As System.EventArgs) Handles Button8.Click
+        Select Case cIndex
+            Case 3
+                cIndex = 99
+                CheckC(Button3, Button8)
+            Case 7
+                cIndex = 99
+                CheckC(Button7, Button8)
+            Case 8
+                cIndex = 99
+                Button8.ForeColor = Color.Black
+            Case 9
+                cIndex = 99
+                CheckC(Button9, Button8)
+            Case 99
+                cIndex = 8
+                Button8.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button9_Click(sender As System.Object, e As System.EventArgs) Handles Button9.Click
+        Select Case cIndex
+            Case 4
+                cIndex = 99
+                CheckC(Button4, Button9)
+            Case 8
+                cIndex = 99
+                CheckC(Button8, Button9)
+            Case 9
+                cIndex = 99
+                Button9.ForeColor = Color.Black
+            Case 10
+                cIndex = 99
+                CheckC(Button10, Button9)
+            Case 13
+                cIndex = 99
+                CheckC(Button13, Button9)
+            Case 99
+                cIndex = 9
+                Button9.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button10_Click(sender As System.Object, e As System.EventArgs) Handles Button10.Click
+        Select Case cIndex
+            Case 5
+                cIndex = 99
+                CheckC(Button5, Button10)
+            Case 9
+                cIndex = 99
+                CheckC(Button9, Button10)
+            Case 10
+                cIndex = 99
+                Button10.ForeColor = Color.Black
+            Case 14
+                cIndex = 99
+                CheckC(Button14, Button10)
+            Case 99
+                cIndex = 10
+                Button10.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button11_Click(sender As System.Object, e As System.EventArgs) Handles Button11.Click
+        Select Case cIndex
+            Case 6
+                cIndex = 99
+                CheckC(Button6, Button11)
+            Case 11
+                cIndex = 99
+                Button11.ForeColor = Color.Black
+            Case 12
+                cIndex = 99
+                CheckC(Button12, Button11)
+            Case 15
+                cIndex = 99
+                CheckC(Button15, Button11)
+            Case 99
+                cIndex = 11
+                Button11.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button12_Click(sender As System.Object, e As System.EventArgs) Handles Button12.Click
+        Select Case cIndex
+            Case 7
+                cIndex = 99
+                CheckC(Button7, Button12)
+            Case 11
+                cIndex = 99
+                CheckC(Button11, Button12)
+            Case 12
+                cIndex = 99
+                Button12.ForeColor = Color.Black
+            Case 16
+                cIndex = 99
+                CheckC(Button16, Button12)
+            Case 99
+                cIndex = 12
+                Button12.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button13_Click(sender As System.Object, e As System.EventArgs) Handles Button13.Click
+        Select Case cIndex
+            Case 9
+                cIndex = 99
+                CheckC(Button9, Button13)
+            Case 13
+                cIndex = 99
+                Button13.ForeColor = Color.Black
+            Case 14
+                cIndex = 99
+                CheckC(Button14, Button13)
+            Case 18
+                cIndex = 99
+                CheckC(Button18, Button13)
+            Case 99
+                cIndex = 13
+                Button13.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button14_Click(sender As System.Object, e As System.EventArgs) Handles Button14.Click
+        Select Case cIndex
+            Case 10
+                cIndex = 99
+                CheckC(Button10, Button14)
+            Case 13
+                cIndex = 99
+                CheckC(Button13, Button14)
+            Case 14
+                cIndex = 99
+                Button14.ForeColor = Color.Black
+            Case 19
+                cIndex = 99
+                CheckC(Button19, Button14)
+            Case 99
+                cIndex = 14
+                Button14.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button15_Click(sender As System.Object, e As System.EventArgs) Handles Button15.Click
+        Select Case cIndex
+            Case 11
+                cIndex = 99
+                CheckC(Button11, Button15)
+            Case 15
+                cIndex = 99
+                Button15.ForeColor = Color.Black
+            Case 16
+                cIndex = 99
+                CheckC(Button16, Button15)
+            Case 20
+                cIndex = 99
+                CheckC(Button20, Button15)
+            Case 99
+                cIndex = 15
+                Button15.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button16_Click(sender As System.Object, e As System.EventArgs) Handles Button16.Click
+        Select Case cIndex
+            Case 12
+                cIndex = 99
+                CheckC(Button12, Button16)
+            Case 15
+                cIndex = 99
+                CheckC(Button15, Button16)
+            Case 16
+                cIndex = 99
+                Button16.ForeColor = Color.Black
+            Case 17
+                cIndex = 99
+                CheckC(Button17, Button16)
+            Case 21
+                cIndex = 99
+                CheckC(Button21, Button16)
+            Case 99
+                cIndex = 16
+                Button16.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button17_Click(sender As System.Object, e As System.EventArgs) Handles Button17.Click
+        Select Case cIndex
+            Case 16
+                cIndex = 99
+                CheckC(Button16, Button17)
+            Case 17
+                cIndex = 99
+                Button17.ForeColor = Color.Black
+            Case 18
+                cIndex = 99
+                CheckC(Button18, Button17)
+            Case 22
+                cIndex = 99
+                CheckC(Button22, Button17)
+            Case 99
+                cIndex = 17
+                Button17.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button18_Click(sender As System.Object, e As System.EventArgs) Handles Button18.Click
+        Select Case cIndex
+            Case 13
+                cIndex = 99
+                CheckC(Button13, Button18)
+            Case 17
+                cIndex = 99
+                CheckC(Button17, Button18)
+            Case 18
+                cIndex = 99
+                Button18.ForeColor = Color.Black
+            Case 19
+                cIndex = 99
+                CheckC(Button19, Button18)
+            Case 23
+                cIndex = 99
+                CheckC(Button23, Button18)
+            Case 99
+                cIndex = 18
+                Button18.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button19_Click(sender As System.Object, e As System.EventArgs) Handles Button19.Click
+        Select Case cIndex
+            Case 14
+                cIndex = 99
+                CheckC(Button14, Button19)
+            Case 18
+                cIndex = 99
+                CheckC(Button18, Button19)
+            Case 19
+                cIndex = 99
+                Button19.ForeColor = Color.Black
+            Case 24
+                cIndex = 99
+                CheckC(Button24, Button19)
+            Case 99
+                cIndex = 19
+                Button19.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button20_Click(sender As System.Object, e As System.EventArgs) Handles Button20.Click
+        Select Case cIndex
+            Case 15
+                cIndex = 99
+                CheckC(Button15, Button20)
+            Case 20
+                cIndex = 99
+                Button20.ForeColor = Color.Black
+            Case 21
+                cIndex = 99
+                CheckC(Button21, Button20)
+            Case 99
+                cIndex = 20
+                Button20.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button21_Click(sender As System.Object, e As System.EventArgs) Handles Button21.Click
+        Select Case cIndex
+            Case 16
+                cIndex = 99
+                CheckC(Button16, Button21)
+            Case 20
+                cIndex = 99
+                CheckC(Button20, Button21)
+            Case 21
+                cIndex = 99
+                Button21.ForeColor = Color.Black
+            Case 22
+                cIndex = 99
+                CheckC(Button22, Button21)
+            Case 99
+                cIndex = 21
+                Button21.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button22_Click(sender As System.Object, e As System.EventArgs) Handles Button22.Click
+        Select Case cIndex
+            Case 17
+                cIndex = 99
+                CheckC(Button17, Button22)
+            Case 21
+                cIndex = 99
+                CheckC(Button21, Button22)
+            Case 22
+                cIndex = 99
+                Button22.ForeColor = Color.Black
+            Case 23
+                cIndex = 99
+                CheckC(Button23, Button22)
+            Case 99
+                cIndex = 22
+                Button22.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button23_Click(sender As System.Object, e As System.EventArgs) Handles Button23.Click
+        Select Case cIndex
+            Case 18
+                cIndex = 99
+                CheckC(Button18, Button23)
+            Case 22
+                cIndex = 99
+                CheckC(Button22, Button23)
+            Case 23
+                cIndex = 99
+                Button23.ForeColor = Color.Black
+            Case 24
+                cIndex = 99
+                CheckC(Button24, Button23)
+            Case 99
+                cIndex = 23
+                Button23.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Button24_Click(sender As System.Object, e As System.EventArgs) Handles Button24.Click
+        Select Case cIndex
+            Case 19
+                cIndex = 99
+                CheckC(Button19, Button24)
+            Case 23
+                cIndex = 99
+                CheckC(Button23, Button24)
+            Case 24
+                cIndex = 99
+                Button24.ForeColor = Color.Black
+            Case 99
+                cIndex = 24
+                Button24.ForeColor = Color.White
+        End Select
+    End Sub
+
+    Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        cIndex = 99             '選択なしで始める
+        ESTARTF()               'Eスタートの案内
+    End Sub
+
+    ''' <summary>
+    ''' Swaps the BackColor of the selected tile and the clicked tile and ends the selection mark.
+    ''' The status shows "Conprite" when every tile's BackColor is the colour its Tag names.
+    ''' </summary>
+    Private Sub CheckC(sButton As Button, cButton As Button)
+        Dim iro As Color        '入れ替え用の色
+        iro = sButton.BackColor
+        sButton.BackColor = cButton.BackColor
+        cButton.BackColor = iro
+        sButton.ForeColor = Color.Black
+
+        ToolStripStatusLabel1.Text = "Conprite"
+        For Each ctl As Control In Me.Controls
+            If TypeOf ctl Is Button AndAlso ctl.BackColor <> Color.FromName(ctl.Tag) Then
+                ToolStripStatusLabel1.Text = ""     'まだ揃っていない
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mixes the board by kaisu random swaps of two tiles through CheckC.
+    ''' </summary>
+    Private Sub Shaffle(kaisu As Integer)
+        Dim i As Integer
+        Randomize()
+        For i = 1 To kaisu
+            CheckC(Me.Controls("Button" & Int(Rnd() * 24 + 1)), Me.Controls("Button" & Int(Rnd() * 24 + 1)))
+        Next
+    End Sub
+
+    Private Sub スタートToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles スタートToolStripMenuItem.Click
+        If cIndex <> 99 Then
+            Me.Controls("Button" & cIndex).ForeColor = Color.Black   '選択の取り消し
+        End If
+        cIndex = 99
+    End Sub
+
+    Private Sub 回混ぜるToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 回混ぜるToolStripMenuItem.Click
+        Shaffle(100)
+    End Sub
+
+    Private Sub 回混ぜるToolStripMenuItem1_Click(sender As System.Object, e As System.EventArgs) Handles 回混ぜるToolStripMenuItem1.Click
+        Shaffle(200)
+    End Sub
+
+    Private Sub 回混ぜるToolStripMenuItem2_Click(sender As System.Object, e As System.EventArgs) Handles 回混ぜるToolStripMenuItem2.Click
+        Shaffle(300)
+    End Sub
 
 End Class
