@@ -10,11 +10,9 @@ Partial Public Class Form1
         Dim btn As EStart       'Eスタート用処理
         Dim readstr As String   '読み込む文字列用
         Dim cn As Integer       'ファイルナンバー
-        Dim bunki As String     '文字列分岐
         ' FreeFile must be called before FileOpen so the number passed to it is not already in
         ' use.
         cn = FreeFile()         'まだ使ってないファイルナンバーの取得
-        bunki = ""              '分岐用文字列の初期化
 
         ' From here any runtime error jumps to ERR1 instead of being thrown to the caller.
         On Error GoTo ERR1      'ファイルが無ければERR1へジャンプ
